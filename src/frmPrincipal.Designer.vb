@@ -1,0 +1,53 @@
+Partial Class frmPrincipal
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PanelFondo As System.Windows.Forms.Panel
+    Friend WithEvents SeparacionInferior As System.Windows.Forms.Panel
+    Friend WithEvents SeparacionSuperior As System.Windows.Forms.Panel
+    Friend WithEvents tmrIdiomas As System.Windows.Forms.Timer
+    Friend WithEvents Bandera As System.Windows.Forms.PictureBox
+    Friend WithEvents bt_salir As System.Windows.Forms.Button
+    Friend WithEvents bt_aceptar As System.Windows.Forms.Button
+    Friend WithEvents pic_icono As System.Windows.Forms.PictureBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Panel_Tactil_pais As PanelTactil2017.PanelTactil
+    Friend WithEvents lb_nombrepais As System.Windows.Forms.Label
+    Friend WithEvents cb_moneda As System.Windows.Forms.ComboBox
+    Friend WithEvents lb_ident As System.Windows.Forms.Label
+    Friend WithEvents lb_impu As System.Windows.Forms.Label
+    Friend WithEvents lb_decimales As System.Windows.Forms.Label
+    Friend WithEvents lb_formatohora As System.Windows.Forms.Label
+    Friend WithEvents Lb_simbolo As System.Windows.Forms.Label
+    Friend WithEvents Lb_moneda As System.Windows.Forms.Label
+    Friend WithEvents rd_24 As System.Windows.Forms.RadioButton
+    Friend WithEvents rd_12 As System.Windows.Forms.RadioButton
+    Friend WithEvents Txt_identificacionfiscal As System.Windows.Forms.TextBox
+    Friend WithEvents txt_impuesto As System.Windows.Forms.TextBox
+    Friend WithEvents txt_decimales As System.Windows.Forms.TextBox
+    Friend WithEvents txt_simbolo As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Panel_activacionfactura As System.Windows.Forms.Panel
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents txtCotDolar As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents txtCotEuro As System.Windows.Forms.TextBox
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents txtCotOtro As System.Windows.Forms.TextBox
+    Friend WithEvents txtNomMoneda As System.Windows.Forms.TextBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents txtSimboloOtro As System.Windows.Forms.TextBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents txtCotBitcoin As System.Windows.Forms.TextBox
+    Friend WithEvents cmdParametrosRepDom As System.Windows.Forms.Button
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents cmdGuardarConcepto As System.Windows.Forms.Button
+    Friend WithEvents Label14 As Label
+End Class
